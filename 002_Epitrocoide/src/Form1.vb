@@ -1,0 +1,58 @@
+Public Class Form1
+    Dim RadioCG As Integer
+    Dim RadioCE As Integer
+    Dim d As Integer
+    Dim AnguloCirculo As Single = 90
+    Dim Delta_Angulo As Single = 0.1
+    Dim Trazoepi As New List(Of Point)
+    Private Sub PictureBox1_Resize(sender As Object, e As EventArgs) Handles PictureBox1.Resize
+        PictureBox1.Refresh()
+    End Sub
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' Math.Sin and Math.Cos read this angle in radians, so 0.1 is added per tick.
+        AnguloCirculo += Delta_Angulo
+        PictureBox1.Invalidate()
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Trazoepi.Clear()
+        PictureBox1.Refresh()
+    End Sub
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Timer1.Enabled = False
+
+    End Sub
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Timer1.Enabled = True
+
+    End Sub
+    Private Sub PictureBox1_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
+        ' The text is converted implicitly, so non-numeric input throws here on every repaint.
+        RadioCG = TxtRadioCG.Text
+        RadioCE = TxtRadioCE.Text
+        d = Txtd.Text
+        e.Graphics.TranslateTransform(CSng(PictureBox1.ClientSize.Width / 2), CSng(PictureBox1.ClientSize.Height / 2))
+        e.Graphics.DrawEllipse(New Pen(Color.Black, 3), CInt(0 - RadioCG), CInt(0 - RadioCG), CInt(2 * RadioCG), CInt(2 * RadioCG))
+        Dim CentroEpiX As Single = CSng((RadioCG + RadioCE) * Math.Sin(AnguloCirculo))
+        Dim CentroEpiY As Single = CSng((RadioCG + RadioCE) * Math.Cos(AnguloCirculo))
+        e.Graphics.DrawEllipse(New Pen(Color.Blue, 3), CSng(CentroEpiX - RadioCE), CSng(CentroEpiY - RadioCE), CSng(2 * RadioCE), CSng(2 * RadioCE))
+        ' "/" on Integers yields a Double, so the ratio is not truncated: with 120, 120 and 60 it
+        ' is 300 / 60 = 5.
+        Dim epix As Single = CSng((RadioCG + RadioCE) * Math.Sin(AnguloCirculo) - d * Math.Sin(((RadioCG + RadioCG + RadioCE) / RadioCE) * AnguloCirculo))
+        Dim epiy As Single = CSng((RadioCG + RadioCE) * Math.Cos(AnguloCirculo) - d * Math.Cos(((RadioCG + RadioCG + RadioCE) / RadioCE) * AnguloCirculo))
+        e.Graphics.DrawLine(New Pen(Color.Brown, 3), CentroEpiX, CentroEpiY, epix, epiy)
+        Dim Pepi As New Point(CInt(epix), CInt(epiy))
+        ' Every paint appends a point, including the Refresh calls on resize and clear, so the
+        ' trace grows until Borrar is pressed.
+        Trazoepi.Add(Pepi)
+        For i As Integer = 1 To Trazoepi.Count - 1
+            e.Graphics.DrawLine(New Pen(Color.Red, 4), Trazoepi(i), Trazoepi(i - 1))
+        Next
+    End Sub
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        TxtRadioCG.Text = 120
+        TxtRadioCE.Text = 60
+        Txtd.Text = 15
+        ' The designer enables the timer, so it is turned off here until Animar is pressed.
+        Timer1.Enabled = False
+    End Sub
+End Class

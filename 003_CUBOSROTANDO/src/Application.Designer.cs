@@ -1,0 +1,8 @@
+using CUBOS_ROTANDO.My;
+
+namespace CUBOS_ROTANDO
+{
+    public partial class Application
+    {
+    }
+}

@@ -35,10 +35,10 @@ Public Class Form1
         Dim CentroEpiX As Single = CSng((RadioCG + RadioCE) * Math.Sin(AnguloCirculo))
         Dim CentroEpiY As Single = CSng((RadioCG + RadioCE) * Math.Cos(AnguloCirculo))
         e.Graphics.DrawEllipse(New Pen(Color.Blue, 3), CSng(CentroEpiX - RadioCE), CSng(CentroEpiY - RadioCE), CSng(2 * RadioCE), CSng(2 * RadioCE))
-        ' "/" on Integers yields a Double, so the ratio is not truncated: with 120, 120 and 60 it
-        ' is 300 / 60 = 5.
-        Dim epix As Single = CSng((RadioCG + RadioCE) * Math.Sin(AnguloCirculo) - d * Math.Sin(((RadioCG + RadioCG + RadioCE) / RadioCE) * AnguloCirculo))
-        Dim epiy As Single = CSng((RadioCG + RadioCE) * Math.Cos(AnguloCirculo) - d * Math.Cos(((RadioCG + RadioCG + RadioCE) / RadioCE) * AnguloCirculo))
+        ' "/" on Integers yields a Double, so the ratio is not truncated: with 120 and 60 it
+        ' is 180 / 60 = 3, as fast as the rolling circle turns.
+        Dim epix As Single = CSng((RadioCG + RadioCE) * Math.Sin(AnguloCirculo) - d * Math.Sin(((RadioCG + RadioCE) / RadioCE) * AnguloCirculo))
+        Dim epiy As Single = CSng((RadioCG + RadioCE) * Math.Cos(AnguloCirculo) - d * Math.Cos(((RadioCG + RadioCE) / RadioCE) * AnguloCirculo))
         e.Graphics.DrawLine(New Pen(Color.Brown, 3), CentroEpiX, CentroEpiY, epix, epiy)
         Dim Pepi As New Point(CInt(epix), CInt(epiy))
         ' Every paint appends a point, including the Refresh calls on resize and clear, so the

@@ -85,4 +85,22 @@ Public Class Form1Tests
             Assert.InRange(Trace(form).Count, 0, 1)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Paint_AddsThePenPointOfTheEpitrochoidOfTheTypedRadii()
+        Using form = OpenForm()
+            form.TxtRadioCG.Text = "100"
+            form.TxtRadioCE.Text = "50"
+            form.Txtd.Text = "40"
+            form.PictureBox1.Refresh()
+            Pump(100)
+            Dim angle As Double = CSng(FieldOf(form, "AnguloCirculo"))
+            Dim pen = Trace(form).Last()
+            ' The centre goes round at R + r = 150, and the pen turns (R + r) / r = 3 times as fast.
+            Dim x = 150 * Math.Sin(angle) - 40 * Math.Sin(3 * angle)
+            Dim y = 150 * Math.Cos(angle) - 40 * Math.Cos(3 * angle)
+            Assert.InRange(pen.X, x - 1, x + 1)
+            Assert.InRange(pen.Y, y - 1, y + 1)
+        End Using
+    End Sub
 End Class

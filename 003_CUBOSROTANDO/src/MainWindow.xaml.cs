@@ -17,7 +17,7 @@ namespace CUBOS_ROTANDO
         {
             X = -40d;
             newpcam = new PerspectiveCamera();
-            Pos1 = new Point3D(-10d, 40d, 40d);
+            Pos1 = new Point3D(-40d, 40d, 40d);
             // Direction is the negation of Pos1, so the camera always looks back through the
             // origin.
             Dir1 = new Point3D(40d, -40d, -40d);

@@ -26,10 +26,10 @@ Public Class Form1
 
     End Sub
     Private Sub PictureBox1_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
-        ' The text is converted implicitly, so non-numeric input throws here on every repaint.
-        RadioCG = TxtRadioCG.Text
-        RadioCE = TxtRadioCE.Text
-        d = Txtd.Text
+        ' A box that is cleared or holds no number, or an r of 0, keeps the last value drawn.
+        If IsNumeric(TxtRadioCG.Text) Then RadioCG = TxtRadioCG.Text
+        If IsNumeric(TxtRadioCE.Text) AndAlso CInt(TxtRadioCE.Text) <> 0 Then RadioCE = TxtRadioCE.Text
+        If IsNumeric(Txtd.Text) Then d = Txtd.Text
         e.Graphics.TranslateTransform(CSng(PictureBox1.ClientSize.Width / 2), CSng(PictureBox1.ClientSize.Height / 2))
         e.Graphics.DrawEllipse(New Pen(Color.Black, 3), CInt(0 - RadioCG), CInt(0 - RadioCG), CInt(2 * RadioCG), CInt(2 * RadioCG))
         Dim CentroEpiX As Single = CSng((RadioCG + RadioCE) * Math.Sin(AnguloCirculo))
@@ -44,9 +44,11 @@ Public Class Form1
         ' Every paint appends a point, including the Refresh calls on resize and clear, so the
         ' trace grows until Borrar is pressed.
         Trazoepi.Add(Pepi)
-        For i As Integer = 1 To Trazoepi.Count - 1
-            e.Graphics.DrawLine(New Pen(Color.Red, 4), Trazoepi(i), Trazoepi(i - 1))
-        Next
+        Using PenTrazo As New Pen(Color.Red, 4)
+            For i As Integer = 1 To Trazoepi.Count - 1
+                e.Graphics.DrawLine(PenTrazo, Trazoepi(i), Trazoepi(i - 1))
+            Next
+        End Using
     End Sub
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TxtRadioCG.Text = 120

@@ -103,4 +103,22 @@ Public Class Form1Tests
             Assert.InRange(pen.Y, y - 1, y + 1)
         End Using
     End Sub
+
+    ' A cleared box, or an r of 0, leaves the paint drawing with the last radii.
+    <Theory>
+    <InlineData("")>
+    <InlineData("0")>
+    Public Sub Paint_KeepsTheLastRadiusWhenTheBoxHoldsNone(text As String)
+        Using form = OpenForm()
+            form.PictureBox1.Refresh()
+            Pump(100)
+            Dim pen = Trace(form).Last()
+            Dim points = Trace(form).Count
+            form.TxtRadioCE.Text = text
+            form.PictureBox1.Refresh()
+            Pump(100)
+            Assert.Equal(points + 1, Trace(form).Count)
+            Assert.Equal(pen, Trace(form).Last())
+        End Using
+    End Sub
 End Class

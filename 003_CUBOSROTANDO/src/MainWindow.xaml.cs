@@ -33,12 +33,12 @@ namespace CUBOS_ROTANDO
         {
             // Hooked before InitializeComponent; the camera is only attached once the viewport is
             // loaded.
-            Loaded += Window1_loades;
+            Loaded += Window1_Loaded;
             InitializeInstanceFields();
             InitializeComponent();
         }
 
-        private void Window1_loades(object sender, RoutedEventArgs e)
+        private void Window1_Loaded(object sender, RoutedEventArgs e)
         {
             Viewport3D1.Camera = newpcam;
             newpcam.Position = Pos1;

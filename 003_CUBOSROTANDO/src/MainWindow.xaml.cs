@@ -1,10 +1,7 @@
 using System;
 using System.Windows;
-using System.Windows.Controls;
 using System.Windows.Media.Media3D;
 using System.Windows.Threading;
-using Microsoft.VisualBasic.CompilerServices;
-using static System.Runtime.CompilerServices.RuntimeHelpers;
 namespace CUBOS_ROTANDO
 {
     public partial class MainWindow

@@ -2,9 +2,7 @@ using System;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Runtime.InteropServices;
-using System.Runtime.CompilerServices;
 using Microsoft.VisualBasic.CompilerServices;
-using Microsoft.VisualBasic.ApplicationServices;
 using Microsoft.VisualBasic;
 
 namespace CUBOS_ROTANDO.My

@@ -31,10 +31,10 @@ Public Class Form1
         If IsNumeric(TxtRadioCE.Text) AndAlso CInt(TxtRadioCE.Text) <> 0 Then RadioCE = TxtRadioCE.Text
         If IsNumeric(Txtd.Text) Then d = Txtd.Text
         e.Graphics.TranslateTransform(CSng(PictureBox1.ClientSize.Width / 2), CSng(PictureBox1.ClientSize.Height / 2))
-        e.Graphics.DrawEllipse(New Pen(Color.Black, 3), CInt(0 - RadioCG), CInt(0 - RadioCG), CInt(2 * RadioCG), CInt(2 * RadioCG))
+        e.Graphics.DrawEllipse(New Pen(Color.Black, 3), -RadioCG, -RadioCG, 2 * RadioCG, 2 * RadioCG)
         Dim CentroEpiX As Single = CSng((RadioCG + RadioCE) * Math.Sin(AnguloCirculo))
         Dim CentroEpiY As Single = CSng((RadioCG + RadioCE) * Math.Cos(AnguloCirculo))
-        e.Graphics.DrawEllipse(New Pen(Color.Blue, 3), CSng(CentroEpiX - RadioCE), CSng(CentroEpiY - RadioCE), CSng(2 * RadioCE), CSng(2 * RadioCE))
+        e.Graphics.DrawEllipse(New Pen(Color.Blue, 3), CentroEpiX - RadioCE, CentroEpiY - RadioCE, 2 * RadioCE, 2 * RadioCE)
         ' "/" on Integers yields a Double, so the ratio is not truncated: with 120 and 60 it
         ' is 180 / 60 = 3, as fast as the rolling circle turns.
         Dim epix As Single = CSng((RadioCG + RadioCE) * Math.Sin(AnguloCirculo) - d * Math.Sin(((RadioCG + RadioCE) / RadioCE) * AnguloCirculo))
